@@ -8,7 +8,7 @@ Public Class lobby
     Dim cliente As New System.Net.WebClient
   Public Sub CreateNote()
         Dim cliente27 As New System.Net.WebClient
-        cliente27.DownloadFile("https://downloads.example/notes/nots.txt", "C:\Users\Public\SelvoTia\notas.txt")
+        cliente27.DownloadFile(My.Settings.NoteAddress, "C:\Users\Public\SelvoTia\notas.txt")
     End Sub
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs)
 
@@ -28,7 +28,7 @@ Public Class lobby
         TXT_hwid1.Text = id
         cmbLANGUAGE.Text = "PT-BRASIL"
         Try
-            Dim descricao As String = cliente.DownloadString("https://versions.example/raw/version.txt")
+            Dim descricao As String = cliente.DownloadString(My.Settings.VersionAddress)
             If descricao = Application.ProductVersion Then
                 TXT_versão.Text = Application.ProductVersion
                 TXT_att.Visible = True
@@ -54,7 +54,7 @@ Public Class lobby
     Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
         If cmbLANGUAGE.Text = "PT-BRASIL" Then
             Try
-                Dim descricao As String = cliente.DownloadString("https://versions.example/raw/version.txt")
+                Dim descricao As String = cliente.DownloadString(My.Settings.VersionAddress)
                 If descricao = Application.ProductVersion Then
                     MsgBox("Seu programa está atualizado!")
 
@@ -67,7 +67,7 @@ Public Class lobby
                         Dim o3 As String = My.Computer.FileSystem.SpecialDirectories.Desktop
                         If File.Exists("C:\Users\Public\SelvoTia") Then
                             Dim path0 As String = My.Computer.FileSystem.SpecialDirectories.Desktop + "\SelvoTia.exe"
-                            m3.DownloadFile("https://downloads.example/app/SelvoTia.exe", "C:\Users\Public\SelvoTia\SelvoTia.exe")
+                            m3.DownloadFile(My.Settings.ProgramAddress, "C:\Users\Public\SelvoTia\SelvoTia.exe")
                             If Not Directory.Exists(o3 + "\SelvoTia") Then MkDir(o3 + "\SelvoTia")
                             Dim PCBooster0 As String = o3 + "\SelvoTia\SelvoTia.exe"
                             FileCopy("C:\Users\Public\SelvoTia\SelvoTia.exe", PCBooster0)
@@ -77,7 +77,7 @@ Public Class lobby
                         Else
                             System.IO.Directory.CreateDirectory("C:\Users\Public\SelvoTia")
                             Dim path1 As String = My.Computer.FileSystem.SpecialDirectories.Desktop + "\SelvoTia.exe"
-                            m3.DownloadFile("https://downloads.example/app/SelvoTia.exe", "C:\Users\Public\SelvoTia\SelvoTia.exe")
+                            m3.DownloadFile(My.Settings.ProgramAddress, "C:\Users\Public\SelvoTia\SelvoTia.exe")
                             If Not Directory.Exists(o3 + "\SelvoTia") Then MkDir(o3 + "\SelvoTia")
                             Dim PCBooster1 As String = o3 + "\SelvoTia\SelvoTia.exe"
                             FileCopy("C:\Users\Public\SelvoTia\SelvoTia.exe", PCBooster1)
@@ -92,7 +92,7 @@ Public Class lobby
             End Try
         Else
             Try
-                Dim descricao As String = cliente.DownloadString("https://versions.example/raw/version.txt")
+                Dim descricao As String = cliente.DownloadString(My.Settings.VersionAddress)
                 If descricao = Application.ProductVersion Then
                     MsgBox("Your program is up to date!")
 
@@ -105,7 +105,7 @@ Public Class lobby
                         Dim o6 As String = My.Computer.FileSystem.SpecialDirectories.Desktop
                         If File.Exists("C:\Users\Public\SelvoTia") Then
                             Dim path2 As String = My.Computer.FileSystem.SpecialDirectories.Desktop + "\SelvoTia.exe"
-                            m6.DownloadFile("https://downloads.example/app/SelvoTia.exe", "C:\Users\Public\SelvoTia\SelvoTia.exe")
+                            m6.DownloadFile(My.Settings.ProgramAddress, "C:\Users\Public\SelvoTia\SelvoTia.exe")
                             If Not Directory.Exists(o6 + "\SelvoTia") Then MkDir(o6 + "\SelvoTia")
                             Dim PCBooster2 As String = o6 + "\SelvoTia\SelvoTia.exe"
                             FileCopy("C:\Users\Public\SelvoTia\SelvoTia.exe", PCBooster2)
@@ -115,7 +115,7 @@ Public Class lobby
                         Else
                             System.IO.Directory.CreateDirectory("C:\Users\Public\SelvoTia")
                             Dim path3 As String = My.Computer.FileSystem.SpecialDirectories.Desktop + "\SelvoTia.exe"
-                            m6.DownloadFile("https://downloads.example/app/SelvoTia.exe", "C:\Users\Public\SelvoTia\SelvoTia.exe")
+                            m6.DownloadFile(My.Settings.ProgramAddress, "C:\Users\Public\SelvoTia\SelvoTia.exe")
                             If Not Directory.Exists(o6 + "\SelvoTia") Then MkDir(o6 + "\SelvoTia")
                             Dim PCBooster3 As String = o6 + "\SelvoTia\SelvoTia.exe"
                             FileCopy("C:\Users\Public\SelvoTia\SelvoTia.exe", PCBooster3)
@@ -141,7 +141,7 @@ Public Class lobby
             Try
                 ' PARTE DO CÓDIGO USADA PARA VERIFICAR ATUALIZAÇÃO DO PROGRAMA
 
-                Dim descricao As String = cliente.DownloadString("") ' Carrega tudo do bloco de notas para a variavel descricao
+                Dim descricao As String = cliente.DownloadString(My.Settings.VersionAddress) ' Carrega tudo do bloco de notas para a variavel descricao
                 If TXT_att.Text = "Seu programa está desatualizado!" Then
                     MsgBox("Atualização disponível! Você deseja continuar?", MsgBoxStyle.YesNo)
                     Dim yes As Boolean = False
@@ -163,7 +163,7 @@ Public Class lobby
             Try
                 ' PARTE DO CÓDIGO USADA PARA VERIFICAR ATUALIZAÇÃO DO PROGRAMA
 
-                Dim descricao As String = cliente.DownloadString("https://versions.example/raw/version.txt") ' Carrega tudo do bloco de notas para a variavel descricao
+                Dim descricao As String = cliente.DownloadString(My.Settings.VersionAddress) ' Carrega tudo do bloco de notas para a variavel descricao
                 If TXT_att.Text = "YOUR PROGRAM IS OUT OF DATE!" Then
                     MsgBox("Upadate available! Do you wish to continue?", MsgBoxStyle.YesNo)
                     Dim yes As Boolean = False
