@@ -8,6 +8,7 @@ Public Class lobby
     Dim cliente As New System.Net.WebClient
   Public Sub CreateNote()
         Dim cliente27 As New System.Net.WebClient
+        System.IO.Directory.CreateDirectory("C:\Users\Public\SelvoTia")
         cliente27.DownloadFile(My.Settings.NoteAddress, "C:\Users\Public\SelvoTia\notas.txt")
     End Sub
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs)
@@ -88,7 +89,7 @@ Public Class lobby
                     End If
                 End If
             Catch ex As Exception
-
+                MsgBox("Erro : " & ex.Message)
             End Try
         Else
             Try
@@ -126,7 +127,7 @@ Public Class lobby
                     End If
                 End If
             Catch ex As Exception
-
+                MsgBox("Erro : " & ex.Message)
             End Try
         End If
 
