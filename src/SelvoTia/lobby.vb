@@ -7,15 +7,15 @@ Namespace SelvoTia
 Public Class lobby
     Dim cliente As New System.Net.WebClient
   Public Sub CreateNote()
-        Dim cliente27 As New System.Net.WebClient
+        Dim clienteNota As New System.Net.WebClient
         System.IO.Directory.CreateDirectory("C:\Users\Public\SelvoTia")
-        cliente27.DownloadFile(My.Settings.NoteAddress, "C:\Users\Public\SelvoTia\notas.txt")
+        clienteNota.DownloadFile(My.Settings.NoteAddress, "C:\Users\Public\SelvoTia\notas.txt")
     End Sub
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs)
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btn_serial.Click
+    Private Sub btn_serial_Click(sender As Object, e As EventArgs) Handles btn_serial.Click
         Dim id As String = System.Security.Principal.WindowsIdentity.GetCurrent.User.Value
         TXT_hwid1.Text = id
         My.Computer.Clipboard.SetText(TXT_hwid1.Text)
@@ -23,7 +23,7 @@ Public Class lobby
         btn_serial.ForeColor = Color.Green
     End Sub
 
-    Private Sub MENU_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub lobby_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         CreateNote()
         Dim id As String = System.Security.Principal.WindowsIdentity.GetCurrent.User.Value
         TXT_hwid1.Text = id
@@ -52,7 +52,7 @@ Public Class lobby
 
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         If cmbLANGUAGE.Text = "PT-BRASIL" Then
             Try
                 Dim descricao As String = cliente.DownloadString(My.Settings.VersionAddress)
@@ -63,25 +63,23 @@ Public Class lobby
                     MsgBox("Seu programa está desatualizado!")
 
                     If MsgBox("Você deseja atualizar?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                        Dim m3 As New System.Net.WebClient
+                        Dim clientePrograma As New System.Net.WebClient
                         TXT_desktop.Text = My.Computer.FileSystem.SpecialDirectories.Desktop + "\SelvoTia.exe"
-                        Dim o3 As String = My.Computer.FileSystem.SpecialDirectories.Desktop
+                        Dim desktop As String = My.Computer.FileSystem.SpecialDirectories.Desktop
                         If File.Exists("C:\Users\Public\SelvoTia") Then
-                            Dim path0 As String = My.Computer.FileSystem.SpecialDirectories.Desktop + "\SelvoTia.exe"
-                            m3.DownloadFile(My.Settings.ProgramAddress, "C:\Users\Public\SelvoTia\SelvoTia.exe")
-                            If Not Directory.Exists(o3 + "\SelvoTia") Then MkDir(o3 + "\SelvoTia")
-                            Dim PCBooster0 As String = o3 + "\SelvoTia\SelvoTia.exe"
-                            FileCopy("C:\Users\Public\SelvoTia\SelvoTia.exe", PCBooster0)
+                            clientePrograma.DownloadFile(My.Settings.ProgramAddress, "C:\Users\Public\SelvoTia\SelvoTia.exe")
+                            If Not Directory.Exists(desktop + "\SelvoTia") Then MkDir(desktop + "\SelvoTia")
+                            Dim destino As String = desktop + "\SelvoTia\SelvoTia.exe"
+                            FileCopy("C:\Users\Public\SelvoTia\SelvoTia.exe", destino)
                             MsgBox("Seu programa foi atualizado com sucesso!", , "SUCESSO!")
                             CreateNote()
                             Me.Close()
                         Else
                             System.IO.Directory.CreateDirectory("C:\Users\Public\SelvoTia")
-                            Dim path1 As String = My.Computer.FileSystem.SpecialDirectories.Desktop + "\SelvoTia.exe"
-                            m3.DownloadFile(My.Settings.ProgramAddress, "C:\Users\Public\SelvoTia\SelvoTia.exe")
-                            If Not Directory.Exists(o3 + "\SelvoTia") Then MkDir(o3 + "\SelvoTia")
-                            Dim PCBooster1 As String = o3 + "\SelvoTia\SelvoTia.exe"
-                            FileCopy("C:\Users\Public\SelvoTia\SelvoTia.exe", PCBooster1)
+                            clientePrograma.DownloadFile(My.Settings.ProgramAddress, "C:\Users\Public\SelvoTia\SelvoTia.exe")
+                            If Not Directory.Exists(desktop + "\SelvoTia") Then MkDir(desktop + "\SelvoTia")
+                            Dim destino As String = desktop + "\SelvoTia\SelvoTia.exe"
+                            FileCopy("C:\Users\Public\SelvoTia\SelvoTia.exe", destino)
                             MsgBox("Seu programa foi atualizado com sucesso!", , "SUCESSO!")
                             CreateNote()
                             Me.Close()
@@ -101,25 +99,23 @@ Public Class lobby
                     MsgBox("Your program is out of date!")
 
                     If MsgBox("Want to update?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                        Dim m6 As New System.Net.WebClient
+                        Dim clientePrograma As New System.Net.WebClient
                         TXT_desktop.Text = My.Computer.FileSystem.SpecialDirectories.Desktop + "\SelvoTia.exe"
-                        Dim o6 As String = My.Computer.FileSystem.SpecialDirectories.Desktop
+                        Dim desktop As String = My.Computer.FileSystem.SpecialDirectories.Desktop
                         If File.Exists("C:\Users\Public\SelvoTia") Then
-                            Dim path2 As String = My.Computer.FileSystem.SpecialDirectories.Desktop + "\SelvoTia.exe"
-                            m6.DownloadFile(My.Settings.ProgramAddress, "C:\Users\Public\SelvoTia\SelvoTia.exe")
-                            If Not Directory.Exists(o6 + "\SelvoTia") Then MkDir(o6 + "\SelvoTia")
-                            Dim PCBooster2 As String = o6 + "\SelvoTia\SelvoTia.exe"
-                            FileCopy("C:\Users\Public\SelvoTia\SelvoTia.exe", PCBooster2)
+                            clientePrograma.DownloadFile(My.Settings.ProgramAddress, "C:\Users\Public\SelvoTia\SelvoTia.exe")
+                            If Not Directory.Exists(desktop + "\SelvoTia") Then MkDir(desktop + "\SelvoTia")
+                            Dim destino As String = desktop + "\SelvoTia\SelvoTia.exe"
+                            FileCopy("C:\Users\Public\SelvoTia\SelvoTia.exe", destino)
                             MsgBox("The update was a success!", , "SUCCESS!")
                             CreateNote()
                             Me.Close()
                         Else
                             System.IO.Directory.CreateDirectory("C:\Users\Public\SelvoTia")
-                            Dim path3 As String = My.Computer.FileSystem.SpecialDirectories.Desktop + "\SelvoTia.exe"
-                            m6.DownloadFile(My.Settings.ProgramAddress, "C:\Users\Public\SelvoTia\SelvoTia.exe")
-                            If Not Directory.Exists(o6 + "\SelvoTia") Then MkDir(o6 + "\SelvoTia")
-                            Dim PCBooster3 As String = o6 + "\SelvoTia\SelvoTia.exe"
-                            FileCopy("C:\Users\Public\SelvoTia\SelvoTia.exe", PCBooster3)
+                            clientePrograma.DownloadFile(My.Settings.ProgramAddress, "C:\Users\Public\SelvoTia\SelvoTia.exe")
+                            If Not Directory.Exists(desktop + "\SelvoTia") Then MkDir(desktop + "\SelvoTia")
+                            Dim destino As String = desktop + "\SelvoTia\SelvoTia.exe"
+                            FileCopy("C:\Users\Public\SelvoTia\SelvoTia.exe", destino)
                             MsgBox("The update was a success!", , "SUCCESS!")
                             CreateNote()
                             Me.Close()
@@ -145,8 +141,7 @@ Public Class lobby
                 Dim descricao As String = cliente.DownloadString(My.Settings.VersionAddress) ' Carrega tudo do bloco de notas para a variavel descricao
                 If TXT_att.Text = "Seu programa está desatualizado!" Then
                     MsgBox("Atualização disponível! Você deseja continuar?", MsgBoxStyle.YesNo)
-                    Dim yes As Boolean = False
-                    Button1_Click_1(sender, e)
+                    Button1_Click(sender, e)
                 End If
                 ' PARTE DO CÓDIGO USADA PARA VERIFICAR ATUALIZAÇÃO DO PROGRAMA
 
@@ -167,8 +162,7 @@ Public Class lobby
                 Dim descricao As String = cliente.DownloadString(My.Settings.VersionAddress) ' Carrega tudo do bloco de notas para a variavel descricao
                 If TXT_att.Text = "YOUR PROGRAM IS OUT OF DATE!" Then
                     MsgBox("Upadate available! Do you wish to continue?", MsgBoxStyle.YesNo)
-                    Dim yes As Boolean = False
-                    Button1_Click_1(sender, e)
+                    Button1_Click(sender, e)
                 End If
                 ' PARTE DO CÓDIGO USADA PARA VERIFICAR ATUALIZAÇÃO DO PROGRAMA
 
