@@ -25,11 +25,9 @@ Public Class BATcreator
 
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
             Me.TextBox1.Text = SaveFileDialog1.FileName
-            Dim AutoPath As String = TextBox1.Text
-            Dim Path As String = AutoPath
 
             ' File.Create replaces any existing file at this path.
-            fc = File.Create(Path)
+            fc = File.Create(TextBox1.Text)
             ' GetBytes writes no byte-order mark, so the file starts with the text itself.
             Dim txt As Byte() = (New UTF8Encoding(True)).GetBytes(TextBox2.Text)
             fc.Write(txt, 0, txt.Length)
@@ -40,7 +38,7 @@ Public Class BATcreator
 
     End Sub
 
-    Private Sub btn_login_Click(sender As Object, e As EventArgs) Handles btn_abrir.Click
+    Private Sub btn_abrir_Click(sender As Object, e As EventArgs) Handles btn_abrir.Click
 
 
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
